@@ -109,6 +109,7 @@ Public Class MainForm
         If CheckBox2.Checked = "False" Then
             Button4.Visible = False
         End If
+        Dim newversion As String = ReadINI("Data", "newversion", inipath) 'before CheckBox1 saves the settings
         CheckBox1.Checked = ReadINI("Data", "clickdialer", inipath)
         If CheckBox1.Checked = "True" Then
             Button3.Visible = True
@@ -116,7 +117,7 @@ Public Class MainForm
         If CheckBox1.Checked = "False" Then
             Button3.Visible = False
         End If
-        newcheck.Checked = ReadINI("Data", "newversion", inipath)
+        newcheck.Checked = newversion
 
     End Sub
     Private Sub MainForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -5,5 +5,5 @@ set -e
 cd "$(dirname "$0")/.."
 dotnet build tests/MainMenu.Tests.vbproj
 packages=$(dotnet nuget locals global-packages --list | sed 's/^global-packages: //')
-bash stubs/start.sh xvfb-run -a mono "$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" \
+bash stubs/start.sh xvfb-run -a mono --debug "$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" \
   "$PWD/tests/bin/Debug/net48/MainMenu.Tests.dll" -parallel none "$@"
