@@ -45,8 +45,8 @@ Public Module Menu
     End Sub
 
     'Raises an event that the menu handles but a test can't cause with a click, such as OnDoubleClick.
-    Public Sub Raise(ByVal target As Control, ByVal method As String, Optional ByVal args As EventArgs = Nothing)
-        target.GetType().GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {If(args, EventArgs.Empty)})
+    Public Sub Raise(ByVal target As Control, ByVal method As String)
+        target.GetType().GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {EventArgs.Empty})
     End Sub
 
     'The lines of the launch log, once it has count of them (the stand-ins run on their own).

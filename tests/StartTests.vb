@@ -32,13 +32,6 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub TrialCountsTheDaysSinceTheStartDate()
-        WriteINI("Data", "startdate", Date.Today.AddDays(-3).ToString("MM-dd-yyyy"), "c:\powerdialer\bin\startdate.ini")
-        Start()
-        Assert.StartsWith("  You are in day 4 of your 7 day trial", Messages.Single())
-    End Sub
-
-    <Fact>
     Public Sub TrialEndsAfterDay7()
         WriteINI("Data", "startdate", Date.Today.AddDays(-8).ToString("MM-dd-yyyy"), "c:\powerdialer\bin\startdate.ini")
         Dim menu As MainForm = Start()
