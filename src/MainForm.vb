@@ -27,6 +27,7 @@ Public Class MainForm
         If Len(EditAccountDisplayName.Text) >= 10 Then
             If Len(EditAccountDisplayName.Text) <= 11 Then
                 cidButton.PerformClick()
+                If EditAccountDisplayName.BackColor = Color.LightBlue Then Exit Sub
                 On Error Resume Next
                 If newcheck.Checked = False Then
                     Process.Start("c:\powerdialer\apps\vpdn.exe")
@@ -570,17 +571,12 @@ Public Class MainForm
         EditAccountDisplayName.Text = v
 
 
-        If Mid(EditAccountDisplayName.Text, 1, 1) = "1" Then
-
-            Exit Sub
-
-        End If
-
-        If Len(EditAccountDisplayName.Text) >= 10 Then
+        If Len(EditAccountDisplayName.Text) >= 10 And Mid(EditAccountDisplayName.Text, 1, 1) <> "1" Then
 
             Dim AccFileCID As String = "C:\powerdialer\bin\zoomaccCID.ini"
 
             WriteINI("Data", "Displayname", EditAccountDisplayName.Text, AccFileCID)
+            EditAccountDisplayName.Modified = False
 
             cidButton.Text = "Caller ID:"
 
@@ -714,11 +710,14 @@ Public Class MainForm
         Dim WC As System.Net.WebClient = New System.Net.WebClient()
         Dim SR As System.IO.StreamReader = New System.IO.StreamReader(WC.OpenRead(verURL))
         Dim page As String = SR.ReadToEnd
+        SR.Close()
+        WC.Dispose()
+        If page = "" Then Exit Sub
 
-        vernum.Text = Trim(page)
+        vernum.Text = page.Trim()
         UpdateCmd.Text = "You have the latest version."
-        If verx = page Then Exit Sub
-        If verx < vernum.Text Then
+        If verx = vernum.Text Then Exit Sub
+        If New Version(verx) < New Version(vernum.Text) Then
             UpdateCmd.Text = "Download Update Ver. " & vernum.Text
         End If
 
@@ -747,6 +746,7 @@ Public Class MainForm
 
     Private Sub MainForm_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.MouseEnter
 
+        If EditAccountDisplayName.Modified Then Exit Sub
         Dim AccFileCID As String = "c:\powerdialer\bin\zoomaccCID.ini"
         EditAccountDisplayName.Text = ReadINI("Data", "Displayname", AccFileCID)
 

@@ -80,14 +80,19 @@ Public Class AccountTests
     Public Sub CallerIdKeepsDigitsAndSavesTenOrMore()
         Dim menu As MainForm = Start()
         menu.EditAccountDisplayName.Text = "(555) 123-4567"
+        menu.EditAccountDisplayName.Modified = True 'as typing leaves it
         Assert.Equal("TO SAVE CLICK HERE:", menu.cidButton.Text)
         menu.cidButton.PerformClick()
         Assert.Equal("5551234567", menu.EditAccountDisplayName.Text)
         Assert.Equal("5551234567", Ini("Displayname", "zoomaccCID.ini"))
         Assert.Equal("Caller ID:", menu.cidButton.Text)
-        menu.EditAccountDisplayName.Text = "5559999"
+        WriteINI("Data", "Displayname", "5554445555", "c:\powerdialer\bin\zoomaccCID.ini")
         Raise(menu, "OnMouseEnter")
-        Assert.Equal("5551234567", menu.EditAccountDisplayName.Text)
+        Assert.Equal("5554445555", menu.EditAccountDisplayName.Text)
+        menu.EditAccountDisplayName.Text = "5559999"
+        menu.EditAccountDisplayName.Modified = True
+        Raise(menu, "OnMouseEnter")
+        Assert.Equal("5559999", menu.EditAccountDisplayName.Text)
     End Sub
 
     <Fact>
@@ -98,7 +103,9 @@ Public Class AccountTests
         Assert.Equal("10 Digits only and 1 is not the first number.", Messages.Last())
         Assert.Equal(Color.LightBlue, menu.EditAccountDisplayName.BackColor)
         menu.EditAccountDisplayName.Text = "15551234567"
+        Messages.Clear()
         menu.cidButton.PerformClick()
+        Assert.Equal({"10 Digits only and 1 is not the first number."}, Messages)
         Assert.False(CheckIni("c:\powerdialer\bin\zoomaccCID.ini"))
     End Sub
 

@@ -30,11 +30,15 @@ Public Class LaunchTests
     End Sub
 
     <Fact>
-    Public Sub PowerDialerRefusesAShortCallerId()
+    Public Sub PowerDialerRefusesAShortCallerIdOrOneStartingWith1()
         Dim menu As MainForm = Start("macAddress=00:11:22:33:44:55")
+        menu.EditAccountDisplayName.Text = "15551234567"
+        menu.Button1.PerformClick()
+        Assert.Equal("10 Digits only and 1 is not the first number.", Messages.Last())
         menu.EditAccountDisplayName.Text = "555123"
         menu.Button1.PerformClick()
         Assert.Equal("Enter a valid Caller Id Number.", Messages.Last())
+        Pump(500)
         Assert.Empty(Launches(0))
     End Sub
 
