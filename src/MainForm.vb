@@ -81,7 +81,7 @@ Public Class MainForm
     Sub LoadIniData()
         On Error Resume Next
         Dim inipath As String = "c:\powerdialer\bin\zoomacc.ini"
-        Dim Value789 As String
+        Dim adminAccess As String
         extPasswordTxT.Text = ReadINI("Data", "extpass", inipath)
         cusNumber.Text = ReadINI("Data", "customernumber", inipath)
         EditAccountUserName.Text = ReadINI("Data", "AuthLogin", inipath)
@@ -92,10 +92,10 @@ Public Class MainForm
         UserAccountTxT.Text = ReadINI("Data", "Login", inipath)
         custNumberTxT.Text = ReadINI("Data", "customernumber", inipath)
         macAddressTxT.Text = ReadINI("Data", "macAddress", inipath)
-        Value789 = ReadINI("Data", "adminaccess", inipath)
+        adminAccess = ReadINI("Data", "adminaccess", inipath)
         ComboBox1.Text = ReadINI("Data", "crmapi", inipath)
         ComboBox2.Text = ReadINI("Data", "emailapi", inipath)
-        If Value789 = "1" Then custNumberTxT.Enabled = True
+        If adminAccess = "1" Then custNumberTxT.Enabled = True
         CheckBox2.Checked = ReadINI("Data", "usecrm", inipath)
         workstationCheck.Checked = ReadINI("Data", "workstation", inipath)
         If workstationCheck.Checked = "True" Then Button4.Visible = False
