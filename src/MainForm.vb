@@ -560,7 +560,7 @@ Public Class MainForm
 
             u = Mid(s, i, 1)
 
-            el = Val(Asc(u))
+            el = Asc(u)
 
             If el < 48 Or el > 57 Then u = ""
 
