@@ -632,7 +632,7 @@ Public Class MainForm
 
         MsgBoxResult = MsgBox(msg, MsgBoxStyle, title)
 
-        If MsgBoxResult = 6 Then
+        If MsgBoxResult = vbYes Then
 
 
             Dim accessnum As String = Mid(custLab.Text, 3, 4)
